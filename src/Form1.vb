@@ -245,7 +245,7 @@ Public Class Form1
         NumericUpDown12.Value = Int(value)
         ' Stored as a plain integer, unlike the fractional keys above.
         value = GetINI("CFG", "MaxRenderCharacter", "20", Path)
-        If value Is DBNull.Value Then
+        If Not IsNumeric(value) Then
             value = "20"
         End If
         NumericUpDown11.Value = Int(value)
@@ -383,11 +383,11 @@ Public Class Form1
     ''' partway through.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' The backup is taken before any key is written. Its name is stamped to the second, and
-        ' File.Copy does not overwrite, so a second save within the same second throws before
-        ' anything is written.
-        If IO.File.Exists(My.Application.Info.DirectoryPath & "\c9.cfg") Then
-            IO.File.Copy(My.Application.Info.DirectoryPath & "\c9.cfg", My.Application.Info.DirectoryPath & "\c9.cfg.bak." & Now.ToString("yyyy年MM月dd日HH时mm分ss秒"))
+        ' The backup is taken before any key is written. Its name is stamped to the second, so a
+        ' second save within the same second keeps the backup already taken in that second.
+        Dim backup As String = My.Application.Info.DirectoryPath & "\c9.cfg.bak." & Now.ToString("yyyy年MM月dd日HH时mm分ss秒")
+        If IO.File.Exists(My.Application.Info.DirectoryPath & "\c9.cfg") AndAlso Not IO.File.Exists(backup) Then
+            IO.File.Copy(My.Application.Info.DirectoryPath & "\c9.cfg", backup)
         End If
         ' Every value is written with a leading space. Reading back is unaffected because
         ' GetPrivateProfileString strips surrounding spaces.
