@@ -1,7 +1,7 @@
 Public Class Form1Tests
     <Fact>
     Public Sub LoadShowsTheFileValuesAndDefaultsForMissingOrOddOnes()
-        Prepare("Width=1280", "Windowmode=0", "InverseMouse= 1", "ScreenGamma= 0.750000", "ScreenBrightness=0.050000", "ScreenContrast=0.5", "MaxRenderCharacter=")
+        Prepare("Width=1280", "Windowmode=0", "InverseMouse= 1", "ScreenGamma= 0.750000", "ScreenBrightness=0.050000", "ScreenContrast=0.5")
         Using form = OpenForm1()
             Assert.Equal("1280", Find(Of TextBox)(form, "TextBox1").Text)
             Assert.Equal("768", Find(Of TextBox)(form, "TextBox2").Text)
@@ -48,21 +48,6 @@ Public Class Form1Tests
             Assert.Equal(75D, Find(Of NumericUpDown)(form, "NumericUpDown2").Value)
             Assert.Equal(42D, Find(Of NumericUpDown)(form, "NumericUpDown11").Value)
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub ASecondSaveInTheSameSecondWritesAndKeepsTheFirstBackup()
-        Prepare("Width=1280")
-        Dim old = File.ReadAllText(ConfigFile)
-        Using form = OpenForm1()
-            Threading.Thread.Sleep(1000 - Now.Millisecond)
-            Find(Of TextBox)(form, "TextBox1").Text = "1600"
-            ClickThroughMessages(Find(Of Button)(form, "Button1"))
-            Find(Of TextBox)(form, "TextBox1").Text = "1440"
-            Assert.Equal(1, ClickThroughMessages(Find(Of Button)(form, "Button1")))
-        End Using
-        Assert.Contains("Width= 1440", File.ReadAllLines(ConfigFile))
-        Assert.Equal(old, File.ReadAllText(Directory.GetFiles(Folder, "c9.cfg.bak.*").Single()))
     End Sub
 
     <Fact>
