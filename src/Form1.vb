@@ -15,29 +15,24 @@ Public Class Form1
     ''' Runtime errors are swallowed by On Error Resume Next, so a failed read yields an empty
     ''' string, never an exception.
     ''' </summary>
-    Function GetINI(Section As String, AppName As String, lpDefault As String, FileName As String) As String
-        Dim strSection As String
-        Dim strAppName As String
-        Dim strDefault As String
+    Function GetINI(Section As String, KeyName As String, lpDefault As String, FileName As String) As String
+        Dim strValue As String
         On Error Resume Next
         ' Pre-sizes the receive buffer to 256 characters. The API fills it in place, so a value
         ' longer than 255 characters comes back truncated.
-        strSection = LSet(strSection, 256)
-        GetPrivateProfileString(Section, AppName, lpDefault, strSection, Len(strSection), FileName)
+        strValue = LSet(strValue, 256)
+        GetPrivateProfileString(Section, KeyName, lpDefault, strValue, Len(strValue), FileName)
         ' The API null-terminates the value inside the padded buffer, so everything from the first
         ' Chr(0) on is dropped.
-        GetINI = Strings.Left(strSection, InStr(strSection, Chr(0)) - 1)
+        GetINI = Strings.Left(strValue, InStr(strValue, Chr(0)) - 1)
     End Function
     ''' <summary>
     ''' Writes one key. The result is the API's return value, nonzero on success. Errors are
     ''' suppressed here and none of the callers check the result.
     ''' </summary>
-    Function WriteINI(Section As String, AppName As String, lpDefault As String, FileName As String) As Long
-        Dim strSection As String
-        Dim strAppName As String
-        Dim strDefault As String
+    Function WriteINI(Section As String, KeyName As String, Value As String, FileName As String) As Long
         On Error Resume Next
-        WriteINI = WritePrivateProfileString(Section, AppName, lpDefault, FileName)
+        WriteINI = WritePrivateProfileString(Section, KeyName, Value, FileName)
     End Function
     Dim Path As String
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
